@@ -733,5 +733,1065 @@ Partial Public Class passwords_shared_editpassword_aspx
         result = htmlForm
         Return result
     End Function
+
+    ' Creates a control of the tree, gives it its ID and sets the code-behind field to it.
+    Private Shared Function __Ctl(Of T As {Control, New})(ByRef field As T, id As String) As T
+        field = New T()
+        field.ID = id
+        Return field
+    End Function
+
+    ' A validator of the page's one group, reported in ValidationSummary1 only.
+    Private Shared Function __Validator(Of T As {BaseValidator, New})(ByRef field As T, id As String, target As String, message As String) As T
+        __Ctl(field, id).ControlToValidate = target
+        field.ErrorMessage = message
+        field.Display = ValidatorDisplay.None
+        field.ValidationGroup = "EditPassword"
+        Return field
+    End Function
+
+    ' Adds a labelled field of MainPanel.
+    Private Shared Function __Field(Of T As Control)(panel As Control, label As String, control As T) As T
+        Dim parser As IParserAccessor = panel
+        parser.AddParsedSubObject(New LiteralControl("<p><label for=""" & control.ID & """>" & label & "</label> "))
+        parser.AddParsedSubObject(control)
+        parser.AddParsedSubObject(New LiteralControl("</p>" & vbLf))
+        Return control
+    End Function
+
+    Protected Overrides Sub FrameworkInitialize()
+        MyBase.FrameworkInitialize()
+        Dim parser As IParserAccessor = Me
+        parser.AddParsedSubObject(New LiteralControl("<!DOCTYPE html>" & vbLf & "<html><head><title>Edit password</title></head><body>" & vbLf))
+        parser.AddParsedSubObject(__BuildControlform1())
+        parser.AddParsedSubObject(New LiteralControl(vbLf & "</body></html>" & vbLf))
+    End Sub
+
+    ' Serves the Page Inspector of the IDE, a host that is absent here: there is nothing to record.
+    Private Sub __PageInspector_SetTraceData(traceData As Object())
+    End Sub
+
+    Private Function __BuildControl__control11() As LiteralControl
+        Return New LiteralControl("<h1>Password entry</h1>")
+    End Function
+
+    Private Function __BuildControlRadScriptManager1() As RadScriptManager
+        Return __Ctl(RadScriptManager1, "RadScriptManager1")
+    End Function
+
+    Private Function __BuildControl__control12() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlTimer1() As Timer
+        __Ctl(Timer1, "Timer1").Enabled = False
+        Timer1.Interval = 5000
+        Return Timer1
+    End Function
+
+    Private Function __BuildControl__control13() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlRadAjaxManager1() As RadAjaxManager
+        Return __Ctl(RadAjaxManager1, "RadAjaxManager1")
+    End Function
+
+    Private Function __BuildControl__control197() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlMainPanel() As RadAjaxPanel
+        Dim parser As IParserAccessor = __Ctl(MainPanel, "MainPanel")
+        parser.AddParsedSubObject(__Ctl(Message, "Message"))
+        Message.EnableViewState = False
+        __Field(MainPanel, "Title", __Ctl(Title, "Title"))
+        __Field(MainPanel, "User name", __Ctl(UserName, "UserName"))
+        __Field(MainPanel, "Description", __Ctl(Description, "Description"))
+        __Field(MainPanel, "Account type", __Ctl(AccountType, "AccountType"))
+        __Field(MainPanel, "URL", __Ctl(URL, "URL"))
+        __Field(MainPanel, "Password", __Ctl(Password, "Password")).TextMode = TextBoxMode.Password
+        __Field(MainPanel, "Confirm password", __Ctl(ConfirmPassword, "ConfirmPassword")).TextMode = TextBoxMode.Password
+        __Field(MainPanel, "Expiry date", __Ctl(ExpiryDate, "ExpiryDate"))
+        __Field(MainPanel, "Notes", __Ctl(Notes, "Notes")).TextMode = TextBoxMode.MultiLine
+        __Field(MainPanel, "Field 1", __Ctl(GenericField1, "GenericField1"))
+        __Field(MainPanel, "Field 2", __Ctl(GenericField2, "GenericField2"))
+        __Field(MainPanel, "Field 3", __Ctl(GenericField3, "GenericField3"))
+        __Field(MainPanel, "Field 4", __Ctl(GenericField4, "GenericField4"))
+        __Field(MainPanel, "Field 5", __Ctl(GenericField5, "GenericField5"))
+        __Field(MainPanel, "Field 6", __Ctl(GenericField6, "GenericField6"))
+        __Field(MainPanel, "Field 7", __Ctl(GenericField7, "GenericField7"))
+        __Field(MainPanel, "Field 8", __Ctl(GenericField8, "GenericField8"))
+        __Field(MainPanel, "Field 9", __Ctl(GenericField9, "GenericField9"))
+        __Field(MainPanel, "Field 10", __Ctl(GenericField10, "GenericField10"))
+        __Field(MainPanel, "Allow export", __Ctl(AllowExport, "AllowExport"))
+        __Field(MainPanel, "Password reset enabled", __Ctl(PasswordResetEnabled, "PasswordResetEnabled"))
+        Return MainPanel
+    End Function
+
+    Private Function __BuildControl__control869() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlResetNotification() As HtmlGenericControl
+        ResetNotification = New HtmlGenericControl("div")
+        ResetNotification.ID = "ResetNotification"
+        ResetNotification.InnerText = "Password reset tasks are pending for this entry."
+        ResetNotification.Visible = False
+        Return ResetNotification
+    End Function
+
+    Private Function __BuildControl__control872() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlViewPermissionsDiv() As HtmlGenericControl
+        ViewPermissionsDiv = New HtmlGenericControl("div")
+        ViewPermissionsDiv.ID = "ViewPermissionsDiv"
+        Return ViewPermissionsDiv
+    End Function
+
+    Private Function __BuildControl__control875() As LiteralControl
+        Return New LiteralControl("<p>")
+    End Function
+
+    Private Function __BuildControlSaveProgressImage() As Image
+        __Ctl(SaveProgressImage, "SaveProgressImage").AlternateText = "Saving"
+        SaveProgressImage.Style("display") = "none"
+        Return SaveProgressImage
+    End Function
+
+    Private Function __BuildControl__control876() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlSaveButton() As LinkButton
+        __Ctl(SaveButton, "SaveButton").Text = "Save"
+        SaveButton.ValidationGroup = "EditPassword"
+        Return SaveButton
+    End Function
+
+    Private Function __BuildControl__control878() As LiteralControl
+        Return New LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlCancelButton() As LinkButton
+        __Ctl(CancelButton, "CancelButton").Text = "Cancel"
+        Return CancelButton
+    End Function
+
+    Private Function __BuildControl__control880() As LiteralControl
+        Return New LiteralControl("</p>" & vbLf & "<div style=""display:none"">")
+    End Function
+
+    Private Function __BuildControlPG_IncludeAlphaSpecial() As CheckBox
+        Return __Ctl(PG_IncludeAlphaSpecial, "PG_IncludeAlphaSpecial")
+    End Function
+
+    Private Function __BuildControl__control881() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlPG_IncludeWordPhrases() As CheckBox
+        Return __Ctl(PG_IncludeWordPhrases, "PG_IncludeWordPhrases")
+    End Function
+
+    Private Function __BuildControl__control882() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlMinLength() As TextBox
+        Return __Ctl(MinLength, "MinLength")
+    End Function
+
+    Private Function __BuildControl__control883() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlMaxLength() As TextBox
+        Return __Ctl(MaxLength, "MaxLength")
+    End Function
+
+    Private Function __BuildControl__control884() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlLowerCaseChars() As CheckBox
+        Return __Ctl(LowerCaseChars, "LowerCaseChars")
+    End Function
+
+    Private Function __BuildControl__control885() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlUpperCaseChars() As CheckBox
+        Return __Ctl(UpperCaseChars, "UpperCaseChars")
+    End Function
+
+    Private Function __BuildControl__control886() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlNumberChars() As CheckBox
+        Return __Ctl(NumberChars, "NumberChars")
+    End Function
+
+    Private Function __BuildControl__control887() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlIncludeHigherAlphaRatio() As CheckBox
+        Return __Ctl(IncludeHigherAlphaRatio, "IncludeHigherAlphaRatio")
+    End Function
+
+    Private Function __BuildControl__control888() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlIncludeAmbiguousChars() As CheckBox
+        Return __Ctl(IncludeAmbiguousChars, "IncludeAmbiguousChars")
+    End Function
+
+    Private Function __BuildControl__control889() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlIncludeSpecialChars() As CheckBox
+        Return __Ctl(IncludeSpecialChars, "IncludeSpecialChars")
+    End Function
+
+    Private Function __BuildControl__control890() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlSpecialChars() As TextBox
+        Return __Ctl(SpecialChars, "SpecialChars")
+    End Function
+
+    Private Function __BuildControl__control891() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlIncludeBrackets() As CheckBox
+        Return __Ctl(IncludeBrackets, "IncludeBrackets")
+    End Function
+
+    Private Function __BuildControl__control892() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlBracketChars() As TextBox
+        Return __Ctl(BracketChars, "BracketChars")
+    End Function
+
+    Private Function __BuildControl__control893() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlPG_NumberOfWords() As TextBox
+        Return __Ctl(PG_NumberOfWords, "PG_NumberOfWords")
+    End Function
+
+    Private Function __BuildControl__control894() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlPG_MaximumWordLength() As TextBox
+        Return __Ctl(PG_MaximumWordLength, "PG_MaximumWordLength")
+    End Function
+
+    Private Function __BuildControl__control895() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlPG_PrefixAppendWords() As TextBox
+        Return __Ctl(PG_PrefixAppendWords, "PG_PrefixAppendWords")
+    End Function
+
+    Private Function __BuildControl__control896() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlPG_SeparateWordsWith() As TextBox
+        Return __Ctl(PG_SeparateWordsWith, "PG_SeparateWordsWith")
+    End Function
+
+    Private Function __BuildControl__control897() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlPG_ExcludeChars() As TextBox
+        Return __Ctl(PG_ExcludeChars, "PG_ExcludeChars")
+    End Function
+
+    Private Function __BuildControl__control898() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlPG_GeneratePattern() As CheckBox
+        Return __Ctl(PG_GeneratePattern, "PG_GeneratePattern")
+    End Function
+
+    Private Function __BuildControl__control899() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlPG_Pattern() As TextBox
+        Return __Ctl(PG_Pattern, "PG_Pattern")
+    End Function
+
+    Private Function __BuildControl__control900() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlResetTaskCount() As TextBox
+        Return __Ctl(ResetTaskCount, "ResetTaskCount")
+    End Function
+
+    Private Function __BuildControl__control901() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalTitle() As TextBox
+        Return __Ctl(OriginalTitle, "OriginalTitle")
+    End Function
+
+    Private Function __BuildControl__control902() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalUserName() As TextBox
+        Return __Ctl(OriginalUserName, "OriginalUserName")
+    End Function
+
+    Private Function __BuildControl__control903() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalDescription() As TextBox
+        Return __Ctl(OriginalDescription, "OriginalDescription")
+    End Function
+
+    Private Function __BuildControl__control904() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalAccountTypeID() As TextBox
+        Return __Ctl(OriginalAccountTypeID, "OriginalAccountTypeID")
+    End Function
+
+    Private Function __BuildControl__control905() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalNotes() As TextBox
+        Return __Ctl(OriginalNotes, "OriginalNotes")
+    End Function
+
+    Private Function __BuildControl__control906() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalURL() As TextBox
+        Return __Ctl(OriginalURL, "OriginalURL")
+    End Function
+
+    Private Function __BuildControl__control907() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalPassword() As TextBox
+        Return __Ctl(OriginalPassword, "OriginalPassword")
+    End Function
+
+    Private Function __BuildControl__control908() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalExpiryDate() As TextBox
+        Return __Ctl(OriginalExpiryDate, "OriginalExpiryDate")
+    End Function
+
+    Private Function __BuildControl__control909() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalAllowExport() As CheckBox
+        Return __Ctl(OriginalAllowExport, "OriginalAllowExport")
+    End Function
+
+    Private Function __BuildControl__control910() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalPasswordResetEnabled() As CheckBox
+        Return __Ctl(OriginalPasswordResetEnabled, "OriginalPasswordResetEnabled")
+    End Function
+
+    Private Function __BuildControl__control911() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalGenericField1() As TextBox
+        Return __Ctl(OriginalGenericField1, "OriginalGenericField1")
+    End Function
+
+    Private Function __BuildControl__control912() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalGenericField2() As TextBox
+        Return __Ctl(OriginalGenericField2, "OriginalGenericField2")
+    End Function
+
+    Private Function __BuildControl__control913() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalGenericField3() As TextBox
+        Return __Ctl(OriginalGenericField3, "OriginalGenericField3")
+    End Function
+
+    Private Function __BuildControl__control914() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalGenericField4() As TextBox
+        Return __Ctl(OriginalGenericField4, "OriginalGenericField4")
+    End Function
+
+    Private Function __BuildControl__control915() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalGenericField5() As TextBox
+        Return __Ctl(OriginalGenericField5, "OriginalGenericField5")
+    End Function
+
+    Private Function __BuildControl__control916() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalGenericField6() As TextBox
+        Return __Ctl(OriginalGenericField6, "OriginalGenericField6")
+    End Function
+
+    Private Function __BuildControl__control917() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalGenericField7() As TextBox
+        Return __Ctl(OriginalGenericField7, "OriginalGenericField7")
+    End Function
+
+    Private Function __BuildControl__control918() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalGenericField8() As TextBox
+        Return __Ctl(OriginalGenericField8, "OriginalGenericField8")
+    End Function
+
+    Private Function __BuildControl__control919() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalGenericField9() As TextBox
+        Return __Ctl(OriginalGenericField9, "OriginalGenericField9")
+    End Function
+
+    Private Function __BuildControl__control920() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalGenericField10() As TextBox
+        Return __Ctl(OriginalGenericField10, "OriginalGenericField10")
+    End Function
+
+    Private Function __BuildControl__control921() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlbottomPositionDivx() As HtmlInputHidden
+        Return __Ctl(bottomPositionDivx, "bottomPositionDivx")
+    End Function
+
+    Private Function __BuildControl__control922() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlBadPasswords() As TextBox
+        Return __Ctl(BadPasswords, "BadPasswords")
+    End Function
+
+    Private Function __BuildControl__control923() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlBadPasswordFound() As TextBox
+        Return __Ctl(BadPasswordFound, "BadPasswordFound")
+    End Function
+
+    Private Function __BuildControl__control924() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlLinkID() As TextBox
+        Return __Ctl(LinkID, "LinkID")
+    End Function
+
+    Private Function __BuildControl__control925() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlPasswordVisible() As TextBox
+        Return __Ctl(PasswordVisible, "PasswordVisible")
+    End Function
+
+    Private Function __BuildControl__control926() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlUserNameVisible() As TextBox
+        Return __Ctl(UserNameVisible, "UserNameVisible")
+    End Function
+
+    Private Function __BuildControl__control927() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlPasswordStrengthVisible() As TextBox
+        Return __Ctl(PasswordStrengthVisible, "PasswordStrengthVisible")
+    End Function
+
+    Private Function __BuildControl__control928() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField1_Visible() As CheckBox
+        Return __Ctl(GenericField1_Visible, "GenericField1_Visible")
+    End Function
+
+    Private Function __BuildControl__control929() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField2_Visible() As CheckBox
+        Return __Ctl(GenericField2_Visible, "GenericField2_Visible")
+    End Function
+
+    Private Function __BuildControl__control930() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField3_Visible() As CheckBox
+        Return __Ctl(GenericField3_Visible, "GenericField3_Visible")
+    End Function
+
+    Private Function __BuildControl__control931() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField4_Visible() As CheckBox
+        Return __Ctl(GenericField4_Visible, "GenericField4_Visible")
+    End Function
+
+    Private Function __BuildControl__control932() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField5_Visible() As CheckBox
+        Return __Ctl(GenericField5_Visible, "GenericField5_Visible")
+    End Function
+
+    Private Function __BuildControl__control933() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField6_Visible() As CheckBox
+        Return __Ctl(GenericField6_Visible, "GenericField6_Visible")
+    End Function
+
+    Private Function __BuildControl__control934() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField7_Visible() As CheckBox
+        Return __Ctl(GenericField7_Visible, "GenericField7_Visible")
+    End Function
+
+    Private Function __BuildControl__control935() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField8_Visible() As CheckBox
+        Return __Ctl(GenericField8_Visible, "GenericField8_Visible")
+    End Function
+
+    Private Function __BuildControl__control936() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField9_Visible() As CheckBox
+        Return __Ctl(GenericField9_Visible, "GenericField9_Visible")
+    End Function
+
+    Private Function __BuildControl__control937() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField10_Visible() As CheckBox
+        Return __Ctl(GenericField10_Visible, "GenericField10_Visible")
+    End Function
+
+    Private Function __BuildControl__control938() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField1FieldType() As TextBox
+        Return __Ctl(GenericField1FieldType, "GenericField1FieldType")
+    End Function
+
+    Private Function __BuildControl__control939() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField2FieldType() As TextBox
+        Return __Ctl(GenericField2FieldType, "GenericField2FieldType")
+    End Function
+
+    Private Function __BuildControl__control940() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField3FieldType() As TextBox
+        Return __Ctl(GenericField3FieldType, "GenericField3FieldType")
+    End Function
+
+    Private Function __BuildControl__control941() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField4FieldType() As TextBox
+        Return __Ctl(GenericField4FieldType, "GenericField4FieldType")
+    End Function
+
+    Private Function __BuildControl__control942() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField5FieldType() As TextBox
+        Return __Ctl(GenericField5FieldType, "GenericField5FieldType")
+    End Function
+
+    Private Function __BuildControl__control943() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField6FieldType() As TextBox
+        Return __Ctl(GenericField6FieldType, "GenericField6FieldType")
+    End Function
+
+    Private Function __BuildControl__control944() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField7FieldType() As TextBox
+        Return __Ctl(GenericField7FieldType, "GenericField7FieldType")
+    End Function
+
+    Private Function __BuildControl__control945() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField8FieldType() As TextBox
+        Return __Ctl(GenericField8FieldType, "GenericField8FieldType")
+    End Function
+
+    Private Function __BuildControl__control946() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField9FieldType() As TextBox
+        Return __Ctl(GenericField9FieldType, "GenericField9FieldType")
+    End Function
+
+    Private Function __BuildControl__control947() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField10FieldType() As TextBox
+        Return __Ctl(GenericField10FieldType, "GenericField10FieldType")
+    End Function
+
+    Private Function __BuildControl__control948() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField1PasswordGeneratorID() As TextBox
+        Return __Ctl(GenericField1PasswordGeneratorID, "GenericField1PasswordGeneratorID")
+    End Function
+
+    Private Function __BuildControl__control949() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField2PasswordGeneratorID() As TextBox
+        Return __Ctl(GenericField2PasswordGeneratorID, "GenericField2PasswordGeneratorID")
+    End Function
+
+    Private Function __BuildControl__control950() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField3PasswordGeneratorID() As TextBox
+        Return __Ctl(GenericField3PasswordGeneratorID, "GenericField3PasswordGeneratorID")
+    End Function
+
+    Private Function __BuildControl__control951() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField4PasswordGeneratorID() As TextBox
+        Return __Ctl(GenericField4PasswordGeneratorID, "GenericField4PasswordGeneratorID")
+    End Function
+
+    Private Function __BuildControl__control952() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField5PasswordGeneratorID() As TextBox
+        Return __Ctl(GenericField5PasswordGeneratorID, "GenericField5PasswordGeneratorID")
+    End Function
+
+    Private Function __BuildControl__control953() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField6PasswordGeneratorID() As TextBox
+        Return __Ctl(GenericField6PasswordGeneratorID, "GenericField6PasswordGeneratorID")
+    End Function
+
+    Private Function __BuildControl__control954() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField7PasswordGeneratorID() As TextBox
+        Return __Ctl(GenericField7PasswordGeneratorID, "GenericField7PasswordGeneratorID")
+    End Function
+
+    Private Function __BuildControl__control955() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField8PasswordGeneratorID() As TextBox
+        Return __Ctl(GenericField8PasswordGeneratorID, "GenericField8PasswordGeneratorID")
+    End Function
+
+    Private Function __BuildControl__control956() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField9PasswordGeneratorID() As TextBox
+        Return __Ctl(GenericField9PasswordGeneratorID, "GenericField9PasswordGeneratorID")
+    End Function
+
+    Private Function __BuildControl__control957() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField10PasswordGeneratorID() As TextBox
+        Return __Ctl(GenericField10PasswordGeneratorID, "GenericField10PasswordGeneratorID")
+    End Function
+
+    Private Function __BuildControl__control958() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalWebUser_ID() As TextBox
+        Return __Ctl(OriginalWebUser_ID, "OriginalWebUser_ID")
+    End Function
+
+    Private Function __BuildControl__control959() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlOriginalWebPassword_ID() As TextBox
+        Return __Ctl(OriginalWebPassword_ID, "OriginalWebPassword_ID")
+    End Function
+
+    Private Function __BuildControl__control960() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlPrivilegedAccountID() As TextBox
+        Return __Ctl(PrivilegedAccountID, "PrivilegedAccountID")
+    End Function
+
+    Private Function __BuildControl__control961() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlUserHasPermissionsToPrivilegedAccountCredential() As TextBox
+        Return __Ctl(UserHasPermissionsToPrivilegedAccountCredential, "UserHasPermissionsToPrivilegedAccountCredential")
+    End Function
+
+    Private Function __BuildControl__control962() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlPermalink() As TextBox
+        Return __Ctl(Permalink, "Permalink")
+    End Function
+
+    Private Function __BuildControl__control963() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlIE11PasswordFieldFix() As TextBox
+        Return __Ctl(IE11PasswordFieldFix, "IE11PasswordFieldFix")
+    End Function
+
+    Private Function __BuildControl__control964() As LiteralControl
+        Return New LiteralControl("</div>")
+    End Function
+
+    Private Function __BuildControlTitle_RequiredFieldValidator() As RequiredFieldValidator
+        Return __Validator(Title_RequiredFieldValidator, "Title_RequiredFieldValidator", "Title", "Enter a title.")
+    End Function
+
+    Private Function __BuildControl__control965() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlUserName_RequiredFieldValidator() As RequiredFieldValidator
+        Return __Validator(UserName_RequiredFieldValidator, "UserName_RequiredFieldValidator", "UserName", "Enter a user name.")
+    End Function
+
+    Private Function __BuildControl__control966() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlDescription_RequiredFieldValidator() As RequiredFieldValidator
+        __Validator(Description_RequiredFieldValidator, "Description_RequiredFieldValidator", "Description", "Enter a description.").Enabled = False
+        Return Description_RequiredFieldValidator
+    End Function
+
+    Private Function __BuildControl__control967() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField1_RequiredFieldValidator() As RequiredFieldValidator
+        __Validator(GenericField1_RequiredFieldValidator, "GenericField1_RequiredFieldValidator", "GenericField1", "Fill in field 1.").Enabled = False
+        Return GenericField1_RequiredFieldValidator
+    End Function
+
+    Private Function __BuildControl__control968() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField2_RequiredFieldValidator() As RequiredFieldValidator
+        __Validator(GenericField2_RequiredFieldValidator, "GenericField2_RequiredFieldValidator", "GenericField2", "Fill in field 2.").Enabled = False
+        Return GenericField2_RequiredFieldValidator
+    End Function
+
+    Private Function __BuildControl__control969() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField3_RequiredFieldValidator() As RequiredFieldValidator
+        __Validator(GenericField3_RequiredFieldValidator, "GenericField3_RequiredFieldValidator", "GenericField3", "Fill in field 3.").Enabled = False
+        Return GenericField3_RequiredFieldValidator
+    End Function
+
+    Private Function __BuildControl__control970() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField4_RequiredFieldValidator() As RequiredFieldValidator
+        __Validator(GenericField4_RequiredFieldValidator, "GenericField4_RequiredFieldValidator", "GenericField4", "Fill in field 4.").Enabled = False
+        Return GenericField4_RequiredFieldValidator
+    End Function
+
+    Private Function __BuildControl__control971() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField5_RequiredFieldValidator() As RequiredFieldValidator
+        __Validator(GenericField5_RequiredFieldValidator, "GenericField5_RequiredFieldValidator", "GenericField5", "Fill in field 5.").Enabled = False
+        Return GenericField5_RequiredFieldValidator
+    End Function
+
+    Private Function __BuildControl__control972() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField6_RequiredFieldValidator() As RequiredFieldValidator
+        __Validator(GenericField6_RequiredFieldValidator, "GenericField6_RequiredFieldValidator", "GenericField6", "Fill in field 6.").Enabled = False
+        Return GenericField6_RequiredFieldValidator
+    End Function
+
+    Private Function __BuildControl__control973() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField7_RequiredFieldValidator() As RequiredFieldValidator
+        __Validator(GenericField7_RequiredFieldValidator, "GenericField7_RequiredFieldValidator", "GenericField7", "Fill in field 7.").Enabled = False
+        Return GenericField7_RequiredFieldValidator
+    End Function
+
+    Private Function __BuildControl__control974() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField8_RequiredFieldValidator() As RequiredFieldValidator
+        __Validator(GenericField8_RequiredFieldValidator, "GenericField8_RequiredFieldValidator", "GenericField8", "Fill in field 8.").Enabled = False
+        Return GenericField8_RequiredFieldValidator
+    End Function
+
+    Private Function __BuildControl__control975() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField9_RequiredFieldValidator() As RequiredFieldValidator
+        __Validator(GenericField9_RequiredFieldValidator, "GenericField9_RequiredFieldValidator", "GenericField9", "Fill in field 9.").Enabled = False
+        Return GenericField9_RequiredFieldValidator
+    End Function
+
+    Private Function __BuildControl__control976() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlGenericField10_RequiredFieldValidator() As RequiredFieldValidator
+        __Validator(GenericField10_RequiredFieldValidator, "GenericField10_RequiredFieldValidator", "GenericField10", "Fill in field 10.").Enabled = False
+        Return GenericField10_RequiredFieldValidator
+    End Function
+
+    Private Function __BuildControl__control977() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlAccountType_RequiredFieldValidator() As CustomValidator
+        __Validator(AccountType_RequiredFieldValidator, "AccountType_RequiredFieldValidator", "AccountType", "Choose an account type.").ValidateEmptyText = True
+        Return AccountType_RequiredFieldValidator
+    End Function
+
+    Private Function __BuildControl__control978() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlURL_RequiredFieldValidator() As RequiredFieldValidator
+        __Validator(URL_RequiredFieldValidator, "URL_RequiredFieldValidator", "URL", "Enter a URL.").Enabled = False
+        Return URL_RequiredFieldValidator
+    End Function
+
+    Private Function __BuildControl__control979() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlPassword_RequiredFieldValidator() As RequiredFieldValidator
+        Return __Validator(Password_RequiredFieldValidator, "Password_RequiredFieldValidator", "Password", "Enter a password.")
+    End Function
+
+    Private Function __BuildControl__control980() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlConfirmPassword_RequiredFieldValidator() As RequiredFieldValidator
+        Return __Validator(ConfirmPassword_RequiredFieldValidator, "ConfirmPassword_RequiredFieldValidator", "ConfirmPassword", "Confirm the password.")
+    End Function
+
+    Private Function __BuildControl__control981() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlExpiryDate_RequiredFieldValidator() As RequiredFieldValidator
+        __Validator(ExpiryDate_RequiredFieldValidator, "ExpiryDate_RequiredFieldValidator", "ExpiryDate", "Enter an expiry date.").Enabled = False
+        Return ExpiryDate_RequiredFieldValidator
+    End Function
+
+    Private Function __BuildControl__control982() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlNotes_RequiredFieldValidator() As RequiredFieldValidator
+        __Validator(Notes_RequiredFieldValidator, "Notes_RequiredFieldValidator", "Notes", "Enter notes.").Enabled = False
+        Return Notes_RequiredFieldValidator
+    End Function
+
+    Private Function __BuildControl__control983() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlCompareValidator1() As CompareValidator
+        __Validator(CompareValidator1, "CompareValidator1", "ConfirmPassword", "The passwords do not match.").ControlToCompare = "Password"
+        Return CompareValidator1
+    End Function
+
+    Private Function __BuildControl__control984() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlRegularExpressionValidator1() As RegularExpressionValidator
+        __Validator(RegularExpressionValidator1, "RegularExpressionValidator1", "URL", "Enter a URL that starts with http:// or https://.").ValidationExpression = "https?://\S+"
+        Return RegularExpressionValidator1
+    End Function
+
+    Private Function __BuildControl__control985() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlValidationSummary1() As ValidationSummary
+        __Ctl(ValidationSummary1, "ValidationSummary1").ValidationGroup = "EditPassword"
+        Return ValidationSummary1
+    End Function
+
+    Private Function __BuildControl__control986() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlhiddenPasswordField() As HtmlInputHidden
+        Return __Ctl(hiddenPasswordField, "hiddenPasswordField")
+    End Function
+
+    Private Function __BuildControl__control987() As LiteralControl
+        Return New LiteralControl(vbLf)
+    End Function
+
+    Private Function __BuildControlhidingClass() As HtmlInputHidden
+        Return __Ctl(hidingClass, "hidingClass")
+    End Function
+
+    Private Function __BuildControl__control988() As LiteralControl
+        Return New LiteralControl("<p>")
+    End Function
+
+    Private Function __BuildControlSaveButton2() As Button
+        __Ctl(SaveButton2, "SaveButton2").Text = "Save"
+        SaveButton2.ValidationGroup = "EditPassword"
+        Return SaveButton2
+    End Function
+
+    Private Function __BuildControl__control989() As LiteralControl
+        Return New LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlAddAuditLink() As LinkButton
+        __Ctl(AddAuditLink, "AddAuditLink").Text = "Add audit entry"
+        Return AddAuditLink
+    End Function
+
+    Private Function __BuildControl__control990() As LiteralControl
+        Return New LiteralControl(" ")
+    End Function
+
+    Private Function __BuildControlStartTimerButton() As Button
+        __Ctl(StartTimerButton, "StartTimerButton").Text = "Check reset tasks"
+        Return StartTimerButton
+    End Function
+
+    Private Function __BuildControl__control991() As LiteralControl
+        Return New LiteralControl("</p>")
+    End Function
 End Class
 End Namespace
