@@ -55,7 +55,7 @@ Partial Public Class passwords_Shared_editpassword
         End Get
     End Property
 
-    Protected Sub Page_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Protected Sub Page_Load(sender As Object, e As EventArgs)
         If IsPostBack Then Return
         AccountType.Items.Add(New ListItem("", ""))
         For Each type As DataRow In Store.Table("AccountTypes").Rows
