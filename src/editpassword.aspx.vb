@@ -55,6 +55,11 @@ Partial Public Class passwords_Shared_editpassword
         End Get
     End Property
 
+    ' Mono indents a multi-line TextBox's text with tabs, which a browser posts back as part of the Notes.
+    Protected Overrides Function CreateHtmlTextWriter(tw As TextWriter) As HtmlTextWriter
+        Return New HtmlTextWriter(tw, String.Empty)
+    End Function
+
     Protected Sub Page_Load(sender As Object, e As EventArgs)
         If IsPostBack Then Return
         AccountType.Items.Add(New ListItem("", ""))

@@ -115,7 +115,7 @@ Public Class PageTests
         Assert.That(id, [Is].Not.Empty)
         Dim shown = GetPage("?PasswordID=" & id)
         Assert.That(Value(shown, "Title"), [Is].EqualTo("New entry"))
-        StringAssert.Contains(">rack 4</textarea>", shown)
+        StringAssert.Contains(">" & vbCrLf & "rack 4</textarea>", shown)
     End Sub
 
     <Test>
