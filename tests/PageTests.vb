@@ -89,8 +89,8 @@ Public Class PageTests
         Return Post(GetPage(), "SaveButton", Entry(pairs))
     End Function
 
-    Private Function StoreRows(table As String) As IEnumerable(Of Data.DataRow)
-        Dim data As New Data.DataSet()
+    Private Function StoreRows(table As String, Optional data As Data.DataSet = Nothing) As IEnumerable(Of Data.DataRow)
+        data = If(data, New Data.DataSet())
         data.ReadXml(Path.Combine(site, "App_Data", "Passwords.xml"), System.Data.XmlReadMode.ReadSchema)
         Return data.Tables(table).Rows.Cast(Of Data.DataRow)()
     End Function
@@ -167,10 +167,23 @@ Public Class PageTests
                     New Dictionary(Of String, String) From {{"Password", "n3w"}, {"ConfirmPassword", "n3w"}})
         Dim pending = StoreRows("ResetTasks").Count(Function(row) CStr(row("PasswordID")) = id)
         Assert.That(pending, [Is].EqualTo(2))
-        page = Post(Post(page, "StartTimerButton", New Dictionary(Of String, String)), "Timer1", New Dictionary(Of String, String))
+        page = Post(page, "StartTimerButton", New Dictionary(Of String, String))
+        StringAssert.Contains("""enabled"":true", page)
+        page = Post(page, "Timer1", New Dictionary(Of String, String))
         Assert.That(Value(page, "ResetTaskCount"), [Is].EqualTo(CStr(pending)))
         StringAssert.Contains("id=""ResetNotification""", page)
-        Dim unchanged = Post(GetPage("?PasswordID=" & id), "SaveButton", New Dictionary(Of String, String) From {{"Title", "Renamed"}})
+        StringAssert.Contains("""enabled"":true", page)
+        Post(GetPage("?PasswordID=" & id), "SaveButton", New Dictionary(Of String, String) From {{"Title", "Renamed"}})
         Assert.That(StoreRows("ResetTasks").Count(Function(row) CStr(row("PasswordID")) = id), [Is].EqualTo(pending))
+        ' The agent on the remote machines marks the tasks done; the next tick hides the notification and stops the timer.
+        Dim store As New Data.DataSet()
+        For Each task In StoreRows("ResetTasks", store)
+            task("Status") = "Done"
+        Next
+        store.WriteXml(Path.Combine(site, "App_Data", "Passwords.xml"), System.Data.XmlWriteMode.WriteSchema)
+        page = Post(page, "Timer1", New Dictionary(Of String, String))
+        Assert.That(Value(page, "ResetTaskCount"), [Is].EqualTo("0"))
+        StringAssert.DoesNotContain("id=""ResetNotification""", page)
+        StringAssert.Contains("""enabled"":false", page)
     End Sub
 End Class
