@@ -89,9 +89,15 @@ Public Class PageTests
         Return Post(GetPage(), "SaveButton", Entry(pairs))
     End Function
 
-    Private Function StoreRows(table As String, Optional data As Data.DataSet = Nothing) As IEnumerable(Of Data.DataRow)
-        data = If(data, New Data.DataSet())
-        data.ReadXml(Path.Combine(site, "App_Data", "Passwords.xml"), System.Data.XmlReadMode.ReadSchema)
+    Private ReadOnly Property StoreFile As String
+        Get
+            Return Path.Combine(site, "App_Data", "Passwords.xml")
+        End Get
+    End Property
+
+    Private Function StoreRows(table As String) As IEnumerable(Of Data.DataRow)
+        Dim data As New Data.DataSet()
+        data.ReadXml(StoreFile, System.Data.XmlReadMode.ReadSchema)
         Return data.Tables(table).Rows.Cast(Of Data.DataRow)()
     End Function
 
@@ -176,11 +182,11 @@ Public Class PageTests
         Post(GetPage("?PasswordID=" & id), "SaveButton", New Dictionary(Of String, String) From {{"Title", "Renamed"}})
         Assert.That(StoreRows("ResetTasks").Count(Function(row) CStr(row("PasswordID")) = id), [Is].EqualTo(pending))
         ' The agent on the remote machines marks the tasks done; the next tick hides the notification and stops the timer.
-        Dim store As New Data.DataSet()
-        For Each task In StoreRows("ResetTasks", store)
+        Dim tasks = StoreRows("ResetTasks")
+        For Each task In tasks
             task("Status") = "Done"
         Next
-        store.WriteXml(Path.Combine(site, "App_Data", "Passwords.xml"), System.Data.XmlWriteMode.WriteSchema)
+        tasks.First().Table.DataSet.WriteXml(StoreFile, System.Data.XmlWriteMode.WriteSchema)
         page = Post(page, "Timer1", New Dictionary(Of String, String))
         Assert.That(Value(page, "ResetTaskCount"), [Is].EqualTo("0"))
         StringAssert.DoesNotContain("id=""ResetNotification""", page)
