@@ -7,7 +7,6 @@ Partial Public Class passwords_shared_editpassword_aspx
 
     <System.Diagnostics.DebuggerNonUserCode>
     Private Function __BuildControlform1() As System.Web.UI.HtmlControls.HtmlForm
-        Dim result As System.Web.UI.HtmlControls.HtmlForm
         Dim htmlForm As System.Web.UI.HtmlControls.HtmlForm = New System.Web.UI.HtmlControls.HtmlForm()
         form1 = htmlForm
         htmlForm.ID = "form1"
@@ -722,16 +721,14 @@ Partial Public Class passwords_shared_editpassword_aspx
         parser.AddParsedSubObject(ctlStartTimerButton)
         lit991 = __BuildControl__control991()
         parser.AddParsedSubObject(lit991)
-        Dim thisPage As passwords_shared_editpassword_aspx = Me
         Dim traceData As Object() = New Object(4) {}
         traceData(0) = htmlForm
         traceData(1) = Nothing
         traceData(2) = 45252
         traceData(3) = 143384
         traceData(4) = False
-        thisPage.__PageInspector_SetTraceData(traceData)
-        result = htmlForm
-        Return result
+        __PageInspector_SetTraceData(traceData)
+        Return htmlForm
     End Function
 
     ' Creates a control of the tree, gives it its ID and sets the code-behind field to it.
